@@ -4,6 +4,20 @@ Partial Public Class HotSpotForm
     Inherits System.Windows.Forms.Form
 
 #Region "Fields"
+    Private Const VK_CAPSLOCK As Integer = &H14
+    Private Const VK_NUMLOCK As Integer = &H90
+    Private Const VK_SCROLL As Integer = &H91
+
+    ''' <summary>
+    ''' The drive type codes that GetDriveType returns.
+    ''' </summary>
+    Public Enum eDeviceType
+        Removable = 2
+        Fixed = 3
+        Network = 4
+        CDROM = 5
+        RemoteOrRamImage = 6
+    End Enum
 #End Region
 
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)

@@ -2,8 +2,6 @@ Imports System.IO
 Partial Public Class HotSpotForm
     Inherits System.Windows.Forms.Form
 
-    Public Property Path As String
-
     Private Sub HotSpotForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A value that fails to convert, such as a non-numeric Width in the registry, skips only
         ' that line, so the control keeps its designer value and loading carries on.

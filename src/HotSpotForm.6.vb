@@ -328,4 +328,28 @@ Partial Public Class HotSpotForm
 
         End If
     End Sub
+
+    ''' <summary>
+    ''' The counterpart of IconActive: HotSpotPictureBox2 and the tray icon get the style's
+    ''' inactive image, the one IconActive shows in HotSpotPictureBox (styles 10 to 38 rest on
+    ''' hdoff). ExtraInd and the floating indicator window then copy HotSpotPictureBox2.
+    ''' </summary>
+    Public Sub IconInactive()
+        Dim Inactive As Icon
+        Select Case IconIndex
+            Case 7, 9 To 38
+                Inactive = My.Resources.hdoff
+            Case 8
+                Inactive = My.Resources.hdoffred
+            Case Else
+                Inactive = My.Resources.hd1
+        End Select
+        HotSpotPictureBox2.Image = Inactive.ToBitmap
+        NotifyIcon1.Icon = Inactive
+        ExtraInd.Image = HotSpotPictureBox2.Image
+        FrmInd.PictureBox1.Image = HotSpotPictureBox2.Image
+        If BlinkMyIcon = True Then
+            Me.Icon = NotifyIcon1.Icon
+        End If
+    End Sub
 End Class
