@@ -68,8 +68,8 @@ DefaultError:
                     LastSavedLOG = Application.StartupPath + "\" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
                 Else
                     If LCase(TextSave.Text) = "datetime" Then 'datetime.log (e.g. 031028-065512.log)
-                        SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Format(Now, "yymmdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
-                        LastSavedLOG = Application.StartupPath + "\" + Format(Now, "yymmdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
+                        SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
+                        LastSavedLOG = Application.StartupPath + "\" + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
                     Else
                         ' This check is case-sensitive: only lowercase "drive" matches, and
                         ' "Drive" falls through to the custom name branch.
@@ -92,8 +92,8 @@ DefaultError:
                 End If
             End If
         Else 'user is exiting, the reason for this is to save a reference log (allback in case user forgote to save the log)
-            SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\saved on program exit " + Format(Now, "yymmdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
-            LastSavedLOG = Application.StartupPath + "\saved on program exit " + Format(Now, "yymmdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
+            SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\saved on program exit " + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
+            LastSavedLOG = Application.StartupPath + "\saved on program exit " + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
         End If
 
         ' Runs for every branch, so the stored last-saved path always follows the name chosen

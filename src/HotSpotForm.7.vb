@@ -84,6 +84,16 @@ Partial Public Class HotSpotForm
 			Exit Sub
 		End Try
 	End Sub
+	Private Sub CheckKeyboard_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckKeyboard.CheckedChanged
+		InteractKeyboard = CheckKeyboard.Checked
+		If InteractKeyboard Then GetKeysStart() Else GetKeysExit()
+	End Sub
+	Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked 'Open last saved log
+		OpenDocument(LastSavedLOG)
+	End Sub
+	Private Sub UpDn1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpDn1.ValueChanged
+		TransactionsLimit = UpDn1.Value
+	End Sub
 	Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked 'Open log folder
 		Try
 			Shell("Explorer.exe " & Application.StartupPath, AppWinStyle.NormalFocus)

@@ -1,0 +1,73 @@
+Imports System.Reflection
+
+Public Class JoinTests
+    Private Const VK_SCROLL As Integer = &H91
+
+    <Fact>
+    Public Sub KeyboardBoxTurnsInteractionOnAndGivesTheLightsBackWhenCleared()
+        Ui.Run(Sub()
+                   Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
+                   Main.RadioButton3.Checked = True
+                   Main.CheckKeyboard.Checked = True
+                   Assert.True(InteractKeyboard)
+                   Main.LogChange("Change: /tmp/keyboard-box")
+                   Assert.Equal(1, Main.GetKeyState(VK_SCROLL))
+                   Main.CheckKeyboard.Checked = False
+                   Assert.False(InteractKeyboard)
+                   Assert.Equal(0, Main.GetKeyState(VK_SCROLL))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LogLimitBoxSetsTheLimit()
+        Ui.Run(Sub()
+                   Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
+                   Main.UpDn1.Value = 3
+                   Assert.Equal(3D, Main.TransactionsLimit)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenLastSavedLogOpensIt()
+        Ui.Run(Sub()
+                   Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
+                   Dim Marker = IO.Path.Combine(IO.Path.GetTempPath(), "ai-opened")
+                   IO.File.Delete(Marker)
+                   LastSavedLOG = IO.Path.Combine(IO.Path.GetTempPath(), "ai-open.sh")
+                   IO.File.WriteAllText(LastSavedLOG, "#!/bin/sh" & vbLf & "touch " & Marker & vbLf)
+                   Shell("chmod +x " & LastSavedLOG, AppWinStyle.Hide, True)
+                   GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
+                       Main.LinkLabel3, {New LinkLabelLinkClickedEventArgs(Main.LinkLabel3.Links(0))})
+                   Dim Until = Now.AddSeconds(5)
+                   While Not IO.File.Exists(Marker) AndAlso Now < Until
+                       Threading.Thread.Sleep(50)
+                   End While
+                   Assert.True(IO.File.Exists(Marker))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DatetimeLogNameHoldsTheMonth()
+        Ui.Run(Sub()
+                   Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
+                   Main.TextSave.Text = "datetime"
+                   Main.SaveLog("normal")
+                   Dim Name = IO.Path.GetFileName(LastSavedLOG.Replace("\", "/"))
+                   IO.File.Delete(LastSavedLOG)
+                   Assert.StartsWith(Format(Now, "yy") & Now.Month.ToString("00") & Format(Now, "dd") & "-", Name)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SplashFollowsTheSettingsSetsShowSplashScreen()
+        Dim App As New ActivityIndicator.My.MyApplication
+        Dim CreateSplash = GetType(ActivityIndicator.My.MyApplication).GetMethod("OnCreateSplashScreen", BindingFlags.NonPublic Or BindingFlags.Instance)
+        PassedCommand = "ai-test-splash"
+        SaveSetting("Activity Indicator", "ai-test-splash", "CheckSplash", "False")
+        CreateSplash.Invoke(App, Nothing)
+        Assert.Null(App.SplashScreen)
+        SaveSetting("Activity Indicator", "ai-test-splash", "CheckSplash", "True")
+        CreateSplash.Invoke(App, Nothing)
+        Assert.IsType(Of ActivityIndicator.SplashScreen1)(App.SplashScreen)
+    End Sub
+End Class
