@@ -131,12 +131,10 @@ NoDrive:
                 "2. If the drive letter selected represents an external disk please be sure that the disk is available." & vbCrLf & _
                 "3. Ensure that the drive is not used exclusively from any other software." & vbCrLf & " ", MsgBoxStyle.Critical, Application.ProductName & " - Error opening drive " & Seldrive)
 
-                Resume Next
             Else
                 DriveError = True
                 Timer1.Enabled = False
                 MsgBox("Error number:" & Err.Number & "- Error description:" & Err.Description, MsgBoxStyle.Critical, Application.ProductName & "- Error selecting drive")
-                Resume Next
             End If
 
         End Set

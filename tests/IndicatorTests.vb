@@ -5,12 +5,12 @@ Public Class IndicatorTests
                    Dim Main = Ui.StartMain("ai-test-indicator", IO.Path.GetTempPath())
                    IconIndex = 8
                    Main.IconActive()
-                   Dim Active = ActivityIndicator.My.Resources.hdonred.ToBitmap.GetPixel(8, 8)
-                   Assert.Equal(Active, CType(Main.HotSpotPictureBox2.Image, Bitmap).GetPixel(8, 8))
+                   Dim Active = Ui.Colour(ActivityIndicator.My.Resources.hdonred)
+                   Assert.Equal(Active, Ui.Colour(Main.HotSpotPictureBox2.Image))
                    Main.IconInactive()
-                   Dim Inactive = ActivityIndicator.My.Resources.hdoffred.ToBitmap.GetPixel(8, 8)
+                   Dim Inactive = Ui.Colour(ActivityIndicator.My.Resources.hdoffred)
                    Assert.NotEqual(Active, Inactive)
-                   Assert.Equal(Inactive, CType(Main.HotSpotPictureBox2.Image, Bitmap).GetPixel(8, 8))
+                   Assert.Equal(Inactive, Ui.Colour(Main.HotSpotPictureBox2.Image))
                    Assert.Same(Main.HotSpotPictureBox2.Image, Main.ExtraInd.Image)
                End Sub)
     End Sub

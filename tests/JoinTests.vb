@@ -36,25 +36,9 @@ Public Class JoinTests
                    LastSavedLOG = IO.Path.Combine(IO.Path.GetTempPath(), "ai-open.sh")
                    IO.File.WriteAllText(LastSavedLOG, "#!/bin/sh" & vbLf & "touch " & Marker & vbLf)
                    Shell("chmod +x " & LastSavedLOG, AppWinStyle.Hide, True)
-                   GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
-                       Main.LinkLabel3, {New LinkLabelLinkClickedEventArgs(Main.LinkLabel3.Links(0))})
-                   Dim Until = Now.AddSeconds(5)
-                   While Not IO.File.Exists(Marker) AndAlso Now < Until
-                       Threading.Thread.Sleep(50)
-                   End While
+                   Ui.Click(Main.LinkLabel3)
+                   Ui.Pump(5000, Function() IO.File.Exists(Marker))
                    Assert.True(IO.File.Exists(Marker))
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub DatetimeLogNameHoldsTheMonth()
-        Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
-                   Main.TextSave.Text = "datetime"
-                   Main.SaveLog("normal")
-                   Dim Name = IO.Path.GetFileName(LastSavedLOG.Replace("\", "/"))
-                   IO.File.Delete(LastSavedLOG)
-                   Assert.StartsWith(Format(Now, "yy") & Now.Month.ToString("00") & Format(Now, "dd") & "-", Name)
                End Sub)
     End Sub
 

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
@@ -33,11 +34,12 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Lets the message loop run (timers, watcher events) for the given time.
+    ''' Lets the message loop run (timers, watcher events) until the condition holds or the time
+    ''' is up.
     ''' </summary>
-    Sub Pump(ByVal Milliseconds As Integer)
+    Sub Pump(ByVal Milliseconds As Integer, Optional ByVal Condition As Func(Of Boolean) = Nothing)
         Dim Until = Now.AddMilliseconds(Milliseconds)
-        While Now < Until
+        While Now < Until AndAlso (Condition Is Nothing OrElse Not Condition())
             Application.DoEvents()
             Thread.Sleep(10)
         End While
@@ -55,5 +57,67 @@ Friend Module Ui
         Main.Show()
         Pump(100)
         Return Main
+    End Function
+
+    ''' <summary>
+    ''' A fresh main window on a new temporary folder, logging plain lines: no time stamp, no
+    ''' filters.
+    ''' </summary>
+    Function StartLogging(ByVal SettingsSetName As String) As HotSpotForm
+        Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "ai-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        IO.Directory.CreateDirectory(Folder)
+        Dim Main = StartMain(SettingsSetName, Folder)
+        Main.CheckTime.Checked = False
+        Main.CheckReal.Checked = False
+        Main.CheckOmit.Checked = False
+        Main.CheckInc.Checked = False
+        Main.CheckChanged.Checked = False
+        Main.CheckDeleted.Checked = False
+        Main.CheckLimitLog.Checked = False
+        Return Main
+    End Function
+
+    ''' <summary>
+    ''' A click, as the mouse gives it, on a control or on a link label's link.
+    ''' </summary>
+    Sub Click(ByVal Target As Control)
+        If TypeOf Target Is LinkLabel Then
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
+                Target, {New LinkLabelLinkClickedEventArgs(CType(Target, LinkLabel).Links(0))})
+        Else
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The colour in the middle of an image or an icon.
+    ''' </summary>
+    Function Colour(ByVal Picture As Object) As Color
+        If TypeOf Picture Is Icon Then Picture = CType(Picture, Icon).ToBitmap
+        Return CType(Picture, Bitmap).GetPixel(8, 8)
+    End Function
+
+    ''' <summary>
+    ''' Runs the body while closing every modal dialog (message boxes, About) it opens, and gives
+    ''' back what each said: the message of a message box, else the dialog's title.
+    ''' </summary>
+    Function Dismissing(ByVal body As Action) As List(Of String)
+        Dim Said As New List(Of String)
+        Dim Closer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Closer.Tick, Sub()
+                                    For Each Dialog In Application.OpenForms.Cast(Of Form)().Where(Function(F) F.Modal).ToList()
+                                        Dim Message = Dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                        Said.Add(If(Message Is Nothing, Dialog.Text, CStr(Message.GetValue(Dialog))))
+                                        Dialog.DialogResult = DialogResult.No
+                                        Dialog.Close()
+                                    Next
+                                End Sub
+        Closer.Start()
+        Try
+            body()
+        Finally
+            Closer.Stop()
+        End Try
+        Return Said
     End Function
 End Module
