@@ -25,7 +25,8 @@ Partial Public Class HotSpotForm
         CheckBox1.Checked = CBool(GetSetting("Activity Indicator", SettingsSet, "Intray", CStr(False)))
 
         If CheckBox1.Checked Then
-            Hide()
+            ' A Hide during Load is undone by the Show that raised Load, so it is posted to run after it.
+            BeginInvoke(New MethodInvoker(AddressOf Hide))
         Else
             Visible = True
             TmrSpace.Enabled = True

@@ -71,8 +71,7 @@ Public Class LogTests
     <Fact>
     Public Sub HeldLinesAreReleasedIntoTheLogAfterMaxHoldTime()
         Ui.Run(Sub()
-                   SaveSetting("Activity Indicator", "ai-test-hold", "Maxholdtime", "1")
-                   Dim Main = Ui.StartLogging("ai-test-hold")
+                   Dim Main = Ui.StartLogging("ai-test-hold", "Maxholdtime=1")
                    Main.CheckHold.Checked = True
                    Assert.Equal("unholding log in 1 secs", Main.StatLblSave.Text)
                    Main.LogChange("Change: /x/held.txt")

@@ -46,11 +46,16 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' A fresh main window started with the given settings set, whose drive is the given folder.
+    ''' A fresh main window started with a new settings set of the given name, whose drive is the
+    ''' given folder, with the given "Key=Value" settings.
     ''' </summary>
-    Function StartMain(ByVal SettingsSetName As String, ByVal Folder As String) As HotSpotForm
+    Function StartMain(ByVal SettingsSetName As String, ByVal Folder As String, ByVal ParamArray Settings() As String) As HotSpotForm
         SaveSetting("Activity Indicator", "General", "Version", Application.ProductVersion)
+        If GetAllSettings("Activity Indicator", SettingsSetName) IsNot Nothing Then DeleteSetting("Activity Indicator", SettingsSetName)
         SaveSetting("Activity Indicator", SettingsSetName, "Drive", Folder)
+        For Each Setting In Settings
+            SaveSetting("Activity Indicator", SettingsSetName, Setting.Split("="c)(0), Setting.Split("="c)(1))
+        Next
         ActivityIndicator.My.MyProject.Forms.HotSpotForm = Nothing
         PassedCommand = SettingsSetName
         Dim Main = ActivityIndicator.My.MyProject.Forms.HotSpotForm
@@ -63,10 +68,10 @@ Friend Module Ui
     ''' A fresh main window on a new temporary folder, logging plain lines: no time stamp, no
     ''' filters.
     ''' </summary>
-    Function StartLogging(ByVal SettingsSetName As String) As HotSpotForm
+    Function StartLogging(ByVal SettingsSetName As String, ByVal ParamArray Settings() As String) As HotSpotForm
         Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "ai-" & Guid.NewGuid().ToString("N").Substring(0, 8))
         IO.Directory.CreateDirectory(Folder)
-        Dim Main = StartMain(SettingsSetName, Folder)
+        Dim Main = StartMain(SettingsSetName, Folder, Settings)
         Main.CheckTime.Checked = False
         Main.CheckReal.Checked = False
         Main.CheckOmit.Checked = False
