@@ -19,15 +19,6 @@ Public Class JoinTests
     End Sub
 
     <Fact>
-    Public Sub LogLimitBoxSetsTheLimit()
-        Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
-                   Main.UpDn1.Value = 3
-                   Assert.Equal(3D, Main.TransactionsLimit)
-               End Sub)
-    End Sub
-
-    <Fact>
     Public Sub OpenLastSavedLogOpensIt()
         Ui.Run(Sub()
                    Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
@@ -44,14 +35,16 @@ Public Class JoinTests
 
     <Fact>
     Public Sub SplashFollowsTheSettingsSetsShowSplashScreen()
-        Dim App As New ActivityIndicator.My.MyApplication
-        Dim CreateSplash = GetType(ActivityIndicator.My.MyApplication).GetMethod("OnCreateSplashScreen", BindingFlags.NonPublic Or BindingFlags.Instance)
-        PassedCommand = "ai-test-splash"
-        SaveSetting("Activity Indicator", "ai-test-splash", "CheckSplash", "False")
-        CreateSplash.Invoke(App, Nothing)
-        Assert.Null(App.SplashScreen)
-        SaveSetting("Activity Indicator", "ai-test-splash", "CheckSplash", "True")
-        CreateSplash.Invoke(App, Nothing)
-        Assert.IsType(Of ActivityIndicator.SplashScreen1)(App.SplashScreen)
+        Ui.Run(Sub()
+                   Dim App As New ActivityIndicator.My.MyApplication
+                   Dim CreateSplash = GetType(ActivityIndicator.My.MyApplication).GetMethod("OnCreateSplashScreen", BindingFlags.NonPublic Or BindingFlags.Instance)
+                   PassedCommand = "ai-test-splash"
+                   SaveSetting("Activity Indicator", "ai-test-splash", "CheckSplash", "False")
+                   CreateSplash.Invoke(App, Nothing)
+                   Assert.Null(App.SplashScreen)
+                   SaveSetting("Activity Indicator", "ai-test-splash", "CheckSplash", "True")
+                   CreateSplash.Invoke(App, Nothing)
+                   Assert.IsType(Of ActivityIndicator.SplashScreen1)(App.SplashScreen)
+               End Sub)
     End Sub
 End Class

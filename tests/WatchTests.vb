@@ -8,7 +8,7 @@ Public Class WatchTests
     <Fact>
     Public Sub ChangeDeleteAndRenameOfARealFileAreLoggedAndBlinkTheIndicator()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartLogging("ai-test-watch")
+                   Dim Main = Ui.StartLogging("ai-test-watch", "Response=500")
                    Dim Folder = Main.Seldrive
                    IconIndex = 1
                    Dim First = IO.Path.Combine(Folder, "a.txt"), Second = IO.Path.Combine(Folder, "b.txt")

@@ -15,6 +15,7 @@ Public Class WindowTests
                    Assert.Equal(Ui.Colour(ActivityIndicator.My.Resources.hdoffred), Ui.Colour(Main.HotSpotPictureBox.Image))
                    Assert.Equal(Ui.Colour(ActivityIndicator.My.Resources.hdonred), Ui.Colour(Main.HotSpotPictureBox3.Image))
                    Assert.Equal(Ui.Colour(ActivityIndicator.My.Resources.hdoffred), Ui.Colour(Main.HotSpotPictureBox2.Image))
+                   Assert.Same(Main.HotSpotPictureBox2.Image, Main.ExtraInd.Image)
                End Sub)
     End Sub
 
