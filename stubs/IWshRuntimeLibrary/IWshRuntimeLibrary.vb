@@ -5,10 +5,7 @@ Imports System.IO
 Namespace IWshRuntimeLibrary
 
     Public Enum WshWindowStyle
-        WshHide = 0
         WshNormalFocus = 1
-        WshMinimizedFocus = 2
-        WshMaximizedFocus = 3
     End Enum
 
     Public Class WshShellClass
