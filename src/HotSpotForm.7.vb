@@ -154,6 +154,9 @@ Partial Public Class HotSpotForm
 			StatLblSave.Text = "unholding log in " & MaxHoldTime & " secs"
 
 		Else
+			If LogTextBox.Text <> "" And HoldTextBox.Text <> "" Then
+				LogTextBox.AppendText(Environment.NewLine)
+			End If
 			LogTextBox.Text = LogTextBox.Text + HoldTextBox.Text
 			' 7 scrolls the text box to the bottom (SB_BOTTOM), so the appended lines are in view.
 			SendMessage(LogTextBox.Handle, WM_VSCROLL, 7, 0)
