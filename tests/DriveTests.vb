@@ -4,7 +4,7 @@ Public Class DriveTests
     <Fact>
     Public Sub DriveListHoldsTheRootFileSystem()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-drives", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-drives", Ui.NewFolder())
                    Main.GetDrives()
                    Assert.Contains("/", Main.ComboBox1.Items.Cast(Of String)())
                End Sub)
@@ -13,7 +13,7 @@ Public Class DriveTests
     <Fact>
     Public Sub CalcSpaceGivesTheFolderFileSystemsFigures()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-drives", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-drives", Ui.NewFolder())
                    Main.CalcSpace()
                    Dim Stat As Statvfs
                    Syscall.statvfs(Main.Seldrive, Stat)
@@ -28,7 +28,7 @@ Public Class DriveTests
     <Fact>
     Public Sub InformationTabSerialNumberComesFromTheFileSystem()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-drives", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-drives", Ui.NewFolder())
                    Dim Stat As Statvfs
                    Syscall.statvfs("/", Stat)
                    Assert.Equal(Math.Abs(BitConverter.ToInt32(BitConverter.GetBytes(Stat.f_fsid), 0)), CInt(Main.GetDriveSerialNumber("/")))

@@ -6,7 +6,7 @@ Public Class JoinTests
     <Fact>
     Public Sub KeyboardBoxTurnsInteractionOnAndGivesTheLightsBackWhenCleared()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-joins", Ui.NewFolder())
                    Main.RadioButton3.Checked = True
                    Main.CheckKeyboard.Checked = True
                    Assert.True(InteractKeyboard)
@@ -21,10 +21,10 @@ Public Class JoinTests
     <Fact>
     Public Sub OpenLastSavedLogOpensIt()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-joins", IO.Path.GetTempPath())
-                   Dim Marker = IO.Path.Combine(IO.Path.GetTempPath(), "ai-opened")
-                   IO.File.Delete(Marker)
-                   LastSavedLOG = IO.Path.Combine(IO.Path.GetTempPath(), "ai-open.sh")
+                   Dim Main = Ui.StartMain("ai-test-joins", Ui.NewFolder())
+                   Dim Folder = Ui.NewFolder()
+                   Dim Marker = IO.Path.Combine(Folder, "opened")
+                   LastSavedLOG = IO.Path.Combine(Folder, "open.sh")
                    IO.File.WriteAllText(LastSavedLOG, "#!/bin/sh" & vbLf & "touch " & Marker & vbLf)
                    Shell("chmod +x " & LastSavedLOG, AppWinStyle.Hide, True)
                    Ui.Click(Main.LinkLabel3)

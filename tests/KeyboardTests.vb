@@ -4,7 +4,7 @@ Public Class KeyboardTests
     <Fact>
     Public Sub LoggedLineBlinksTheChosenLockLightAndTimer1TurnsItOff()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-keyboard", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-keyboard", Ui.NewFolder())
                    WhichKey = "scroll"
                    InteractKeyboard = True
                    Dim Before = Main.GetKeyState(VK_SCROLL)

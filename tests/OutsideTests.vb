@@ -21,7 +21,7 @@ Public Class OutsideTests
     <Fact>
     Public Sub StartWithWindowsWritesAndRemovesTheRunValue()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-run", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-run", Ui.NewFolder())
                    Dim RunKey = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
                    Main.CheckBox6.Checked = True
                    Assert.Equal(Application.ExecutablePath, Registry.CurrentUser.OpenSubKey(RunKey).GetValue("Activity Indicator"))
@@ -33,7 +33,7 @@ Public Class OutsideTests
     <Fact>
     Public Sub ShortcutMenuWritesADesktopShortcut()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-shortcut", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-shortcut", Ui.NewFolder())
                    Dim Desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
                    IO.Directory.CreateDirectory(Desktop)
                    Dim Shortcut = IO.Path.Combine(Desktop, "Activity Indicator (Settings1).lnk")

@@ -22,7 +22,7 @@ Public Class PanelTests
     <Fact>
     Public Sub PanelKeepsItsPlaceOpacitySnapAndPinInTheSettingsSet()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-panel-choices", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-panel-choices", Ui.NewFolder())
                    Main.ChkShowActivity.Checked = True
                    Dim Panel = ActivityIndicator.My.MyProject.Forms.FrmLatestLines
                    Panel.ToolStripMenuItem6.PerformClick()

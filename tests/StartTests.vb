@@ -9,7 +9,7 @@ Public Class StartTests
                    GetType(ActivityIndicator.My.MyApplication).GetMethod("OnInitialize", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
                        New ActivityIndicator.My.MyApplication, {New ReadOnlyCollection(Of String)({"ai-test-set2"})})
                    Assert.Equal("ai-test-set2", PassedCommand)
-                   Dim Folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "ai-start")).FullName
+                   Dim Folder = Ui.NewFolder()
                    Dim Main = Ui.StartMain("ai-test-set2", Folder, "Response=300")
                    Assert.Equal("ai-test-set2", SettingsSet)
                    Assert.Equal(Folder, Main.TextBox1.Text)
@@ -21,7 +21,7 @@ Public Class StartTests
     <Fact>
     Public Sub FirstRunShowsNewInstallationAndStartInTrayStartsHidden()
         Ui.Run(Sub()
-                   Ui.StartMain("ai-test-first", IO.Path.GetTempPath(), "Intray=True")
+                   Ui.StartMain("ai-test-first", Ui.NewFolder(), "Intray=True")
                    DeleteSetting("Activity Indicator", "General", "Version")
                    ActivityIndicator.My.MyProject.Forms.HotSpotForm = Nothing
                    Dim Main = ActivityIndicator.My.MyProject.Forms.HotSpotForm

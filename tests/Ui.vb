@@ -7,6 +7,18 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
     Private LoopForm As Form
+    Private TestFolders As String
+
+    ''' <summary>
+    ''' A fresh empty folder of the test's own, under one folder that is removed when the run ends.
+    ''' </summary>
+    Function NewFolder() As String
+        If TestFolders Is Nothing Then
+            TestFolders = IO.Path.Combine(IO.Path.GetTempPath(), "ai-tests-" & Process.GetCurrentProcess().Id)
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() IO.Directory.Delete(TestFolders, True)
+        End If
+        Return IO.Directory.CreateDirectory(IO.Path.Combine(TestFolders, Guid.NewGuid().ToString("N").Substring(0, 8))).FullName
+    End Function
 
     Sub Run(ByVal body As Action)
         If LoopForm Is Nothing Then
@@ -65,13 +77,11 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' A fresh main window on a new temporary folder, logging plain lines: no time stamp, no
+    ''' A fresh main window on a folder of its own, logging plain lines: no time stamp, no
     ''' filters.
     ''' </summary>
     Function StartLogging(ByVal SettingsSetName As String, ByVal ParamArray Settings() As String) As HotSpotForm
-        Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "ai-" & Guid.NewGuid().ToString("N").Substring(0, 8))
-        IO.Directory.CreateDirectory(Folder)
-        Dim Main = StartMain(SettingsSetName, Folder, Settings)
+        Dim Main = StartMain(SettingsSetName, NewFolder(), Settings)
         Main.CheckTime.Checked = False
         Main.CheckReal.Checked = False
         Main.CheckOmit.Checked = False

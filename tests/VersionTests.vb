@@ -31,7 +31,7 @@ Public Class VersionTests
     <Fact>
     Public Sub VersionCheckTellsANewerPublishedVersionFromAnOlderOne()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-version", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-version", Ui.NewFolder())
                    Dim Newer = CheckWithPublished(Main, "99.0.0")
                    Assert.Equal({"Newer version found! Version 99.0.0 is released." & vbCrLf & "Would you like to open download site?"}, Newer)
                    Assert.Equal("99.0.0", Main.GetFileContents(IO.Path.Combine(Application.StartupPath, "Versioncheckfile.txt")))

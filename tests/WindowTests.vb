@@ -6,7 +6,7 @@ Public Class WindowTests
     <Fact>
     Public Sub IconSetClickStoresTheStyleAndShowsItAtOnce()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-icons", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-icons", Ui.NewFolder())
                    Ui.Click(Main.LinkLabel1)
                    Assert.True(Showing(Of FrmIcons)())
                    Ui.Click(ActivityIndicator.My.MyProject.Forms.FrmIcons.PictureBox8)
@@ -22,7 +22,7 @@ Public Class WindowTests
     <Fact>
     Public Sub TrayButtonHidesTheWindowAndTheTrayMenuBringsItBackWithStayOnTopInStep()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-tray", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-tray", Ui.NewFolder())
                    Main.MyCancelButton.PerformClick()
                    Assert.False(Main.Visible)
                    Assert.False(Main.IsDisposed)
@@ -42,7 +42,7 @@ Public Class WindowTests
     <Fact>
     Public Sub ExtraIndicatorFollowsItsBoxMenuAndClickAndBlinks()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-extra", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-extra", Ui.NewFolder())
                    Main.CheckBox4.Checked = True
                    Assert.True(Showing(Of FrmInd)())
                    Assert.True(Main.ShowExtraIndicatorToolStripMenuItem.Checked)
@@ -60,7 +60,7 @@ Public Class WindowTests
     <Fact>
     Public Sub AboutButtonAndBothMenuItemsShowTheAboutDialog()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-about", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-about", Ui.NewFolder())
                    Dim Said = Ui.Dismissing(Sub()
                                                 Main.Button1.PerformClick()
                                                 Main.AboutToolStripMenuItem.PerformClick()
@@ -73,7 +73,7 @@ Public Class WindowTests
     <Fact>
     Public Sub GuideMenuShowsTheGuideWithItsText()
         Ui.Run(Sub()
-                   Dim Main = Ui.StartMain("ai-test-guide", IO.Path.GetTempPath())
+                   Dim Main = Ui.StartMain("ai-test-guide", Ui.NewFolder())
                    Dim Guide = ActivityIndicator.My.MyProject.Forms.FrmGuide1
                    Dim Said = Ui.Dismissing(Sub() Main.HowToMakeASecongInstanceToolStripMenuItem.PerformClick())
                    Assert.Equal({"Guide - How to make a second instance"}, Said)
