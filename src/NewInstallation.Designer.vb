@@ -40,6 +40,8 @@ Partial Class NewInstallation
         'NewInstallation
         '
         Me.AcceptButton = Me.OKButton
+        Me.AutoSize = True
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(344, 147)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.OKButton)
@@ -47,6 +49,7 @@ Partial Class NewInstallation
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "NewInstallation"
+        Me.Padding = New System.Windows.Forms.Padding(0, 0, 12, 12)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Activity Indicator - New installation"
         Me.TopMost = True
