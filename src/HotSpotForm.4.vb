@@ -29,23 +29,24 @@ Partial Public Class HotSpotForm
                 ia = Split(TextOmit.Text, ";")
                 uba = UBound(ia)
                 For i = 0 To uba
-                    ' Each piece not found adds -1, so with "tmp;log" and "log" found at index 10
-                    ' the sum is -1 + 10 = 9 and the line is omitted. An empty piece, as after a
-                    ' trailing ";", adds 0.
-                    Ignore = Ignore + LCase(s).IndexOf(LCase(ia(i)))
+                    ' Each piece found adds its index + 1, one not found adds 0, so the sum is > 0
+                    ' when any piece is found, also at the start of the line. An empty piece, as
+                    ' after a trailing ";", adds nothing.
+                    If ia(i) <> "" Then Ignore = Ignore + LCase(s).IndexOf(LCase(ia(i))) + 1
                 Next
             Else
-                ' With an empty TextOmit, IndexOf("") returns 0, which is not > 0, so nothing is
-                ' omitted.
-                Ignore = LCase(s).IndexOf(LCase(TextOmit.Text))
+                ' With an empty TextOmit, Ignore stays 0, which is not > 0, so nothing is omitted.
+                If TextOmit.Text <> "" Then Ignore = LCase(s).IndexOf(LCase(TextOmit.Text)) + 1
             End If
 
-            Dim Include As Object = 0
+            ' For a list, Include starts at -1 and each piece found raises it by its index + 1, so it
+            ' stays < 0 only when no piece is found.
+            Dim Include As Object = -1
             If LCase(TextInc.Text).IndexOf(";") > 0 Then
                 ia = Split(TextInc.Text, ";")
                 uba = UBound(ia)
                 For i = 0 To uba
-                    Include = Include + LCase(s).IndexOf(LCase(ia(i)))
+                    If ia(i) <> "" Then Include = Include + LCase(s).IndexOf(LCase(ia(i))) + 1
                 Next
             Else
                 ' With an empty TextInc, IndexOf("") returns 0, which is not < 0, so every line

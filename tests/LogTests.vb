@@ -10,6 +10,10 @@ Public Class LogTests
                    Main.TextOmit.Text = "hidden"
                    Main.LogChange("Change: /x/hidden.txt")
                    Main.LogChange("Change: /x/shown.txt")
+                   Main.TextOmit.Text = "delete;tmp"
+                   Main.LogChange("Delete: /x/gone.txt")
+                   Main.TextOmit.Text = "change"
+                   Main.LogChange("Change: /x/change.txt")
                    Main.TextOmit.Text = ""
                    Main.LogChange("Change: /x/any.txt")
                    Assert.Equal({"Change: /x/open.txt", "Change: /x/shown.txt", "Change: /x/any.txt"}, Main.LogTextBox.Lines)
@@ -27,9 +31,11 @@ Public Class LogTests
                    Main.TextInc.Text = "only"
                    Main.LogChange("Change: /x/only.txt")
                    Main.LogChange("Change: /x/not.txt")
+                   Main.TextInc.Text = "change;keep"
+                   Main.LogChange("Change: /x/first.txt")
                    Main.TextInc.Text = ""
                    Main.LogChange("Change: /x/every.txt")
-                   Assert.Equal({"Change: /x/keep.txt", "Change: /x/only.txt", "Change: /x/every.txt"}, Main.LogTextBox.Lines)
+                   Assert.Equal({"Change: /x/keep.txt", "Change: /x/only.txt", "Change: /x/first.txt", "Change: /x/every.txt"}, Main.LogTextBox.Lines)
                End Sub)
     End Sub
 
