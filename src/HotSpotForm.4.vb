@@ -93,12 +93,12 @@ Partial Public Class HotSpotForm
                     SendMessage(LogTextBox.Handle, WM_VSCROLL, SB_BOTTOM, 0)
                 End If
                 If (LinesLogged >= TransactionsLimit) Then
-                    ' Only CheckLimitLog.Enabled is tested, and EnableDisableLogComponents ties it
-                    ' to CheckEnableLog. Without autosave, Reset runs alone.
-                    If (Me.CheckAutoSave.Checked) And (Me.CheckLimitLog.Enabled) Then
+                    ' The limit applies only while "Log limit" is ticked. Without autosave, Reset
+                    ' runs alone.
+                    If (Me.CheckAutoSave.Checked) And (Me.CheckLimitLog.Checked) Then
                         SaveLog("normal")
                         Me.Reset()
-                    ElseIf (Not (Me.CheckAutoSave.Checked)) And (Me.CheckLimitLog.Enabled) Then
+                    ElseIf (Not (Me.CheckAutoSave.Checked)) And (Me.CheckLimitLog.Checked) Then
                         Me.Reset()
                     End If
                 End If

@@ -96,8 +96,12 @@ Public Class LogTests
     Public Sub LogLimitResetsTheLogAndSavesItFirstWithAutosave()
         Ui.Run(Sub()
                    Dim Main = Ui.StartLogging("ai-test-limit")
-                   Main.CheckLimitLog.Checked = True
                    Main.UpDn1.Value = 2
+                   Main.LogChange("Change: /x/unlimited.txt")
+                   Main.LogChange("Change: /x/unlimited.txt")
+                   Assert.Equal(2, Main.LogTextBox.Lines.Length)
+                   Main.LogClearButton.PerformClick()
+                   Main.CheckLimitLog.Checked = True
                    Main.TextSave.Text = "ai-test-autosave"
                    Main.LogChange("Change: /x/1.txt")
                    Main.LogChange("Change: /x/2.txt")
