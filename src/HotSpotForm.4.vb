@@ -9,7 +9,9 @@ Partial Public Class HotSpotForm
     Inherits System.Windows.Forms.Form
 
     Sub LogChange(ByVal s As String)
-        Dim V As Object
+        ' This split runs before the timestamp is added, so V(0) holds the untimestamped prefix
+        ' that is published to Smartie below, also for a line that is not logged.
+        Dim V As Object = Split(s, ": ")
         Dim OrigLine As Object = s
         On Error Resume Next
         ' This is checked before filtering, so once the count reaches UpperLimit the save runs on
@@ -65,9 +67,6 @@ Partial Public Class HotSpotForm
                 ' OldLine changes only for lines that get logged, so CheckReal drops a line only
                 ' when it repeats the last logged one.
                 OldLine = s
-                ' This split runs before the timestamp is added, so V(0) holds the untimestamped
-                ' prefix that is published to Smartie below.
-                V = Split(s, ": ")
                 If CheckTime.Checked Then
                     ' Gives HH:mm:ss and two spaces, for example "09:05:03  ".
                     s = Format(Hour(Now), "00") & ":" & Format(Minute(Now), "00") & ":" & Format(Second(Now), "00") & "  " & s

@@ -14,6 +14,10 @@ Public Class OutsideTests
                    Assert.Equal("Change", GetSetting("Activity Indicator", "Smartie", "ExtremeLine2"))
                    Ui.Pump(Main.Timer1.Interval + 500, Function() Not Main.Timer1.Enabled)
                    Assert.Equal("0", GetSetting("Activity Indicator", "Smartie", "Activity"))
+                   Main.CheckEnableLog.Checked = False
+                   Main.LogChange("Change: /x/unlogged.txt")
+                   Assert.Equal("/", GetSetting("Activity Indicator", "Smartie", "Detailed"))
+                   Assert.Equal("/x/unlogged.txt", GetSetting("Activity Indicator", "Smartie", "ExtremeLine"))
                    Main.CheckBox2.Checked = False
                End Sub)
     End Sub
