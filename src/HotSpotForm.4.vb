@@ -384,10 +384,10 @@ Partial Public Class HotSpotForm
     End Sub
 
     ''' <summary>
-    ''' Returns True only when both the write and the close succeed. StreamWriter(path) overwrites
-    ''' any existing file.
+    ''' Returns True only when both the write and the close succeed, else False with the message in
+    ''' ErrInfo. StreamWriter(path) overwrites any existing file.
     ''' </summary>
-    Public Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByVal ErrInfo As String = "") As Boolean
+    Public Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByRef ErrInfo As String = "") As Boolean
         Dim bAns As Boolean = False
         Dim objReader As StreamWriter
         Try

@@ -35,13 +35,14 @@ DefaultError:
         ' fails. Only the status text shows whether it worked.
         On Error Resume Next
         Dim LastLog As Object
+        Dim SaveError As String = ""
         LastLog = LastSavedLOG
         ' Left(Seldrive, 1) takes the drive letter, so "C:\" gives "C".
-        SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " force saved log " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
+        SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " force saved log " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", SaveError)
         LastSavedLOG = Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " force saved log " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
         SaveSetting("Activity Indicator", SettingsSet, "LastSavedLog", LastSavedLOG)
         LinkLabel3.Visible = True
-        If Err.Number = 0 Then StatLblSave.Text = "            Successfully saved"
+        If Err.Number = 0 And SaveError = "" Then StatLblSave.Text = "            Successfully saved"
     End Sub
 
 
@@ -52,6 +53,7 @@ DefaultError:
     Public Sub SaveLog(ByVal FName As Object)
         On Error GoTo CantSaveLogOops
         Dim LastLog As Object
+        Dim SaveError As String = ""
         ' The previous path is kept so the handler can write it back to the settings if the save
         ' fails.
         LastLog = LastSavedLOG
@@ -60,31 +62,31 @@ DefaultError:
             ' These name checks ignore case. Each timestamp is zero-padded HHMMSS, so 6:36:12
             ' gives "063612".
             If LCase(TextSave.Text) = "default" Then 'drive letter and time (e.g. c drive log saved at 063612.log)
-                SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive log saved at " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
+                SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive log saved at " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", SaveError)
                 LastSavedLOG = Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive log saved at " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
             Else
                 If LCase(TextSave.Text) = "time" Then
-                    SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
+                    SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", SaveError)
                     LastSavedLOG = Application.StartupPath + "\" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
                 Else
                     If LCase(TextSave.Text) = "datetime" Then 'datetime.log (e.g. 031028-065512.log)
-                        SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
+                        SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", SaveError)
                         LastSavedLOG = Application.StartupPath + "\" + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
                     Else
                         ' This check is case-sensitive: only lowercase "drive" matches, and
                         ' "Drive" falls through to the custom name branch.
                         If TextSave.Text = "drive" Then 'drive.log
-                            SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive.log", "")
+                            SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive.log", SaveError)
                             LastSavedLOG = Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive.log"
                         Else
                             ' Trim makes a name of only spaces count as empty.
                             If Trim(TextSave.Text) = "" Then 'no name given, use drive letter and timestamp
-                                SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive log - timestamp " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
+                                SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive log - timestamp " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", SaveError)
                                 LastSavedLOG = Application.StartupPath + "\" + Microsoft.VisualBasic.Left(Seldrive, 1) + " drive log - timestamp " + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
                             Else 'custom save
                                 ' The typed text goes into the path unchanged, with ".log"
                                 ' appended.
-                                SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + TextSave.Text + ".log", "")
+                                SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\" + TextSave.Text + ".log", SaveError)
                                 LastSavedLOG = Application.StartupPath + "\" + TextSave.Text + ".log"
                             End If
                         End If
@@ -92,10 +94,12 @@ DefaultError:
                 End If
             End If
         Else 'user is exiting, the reason for this is to save a reference log (allback in case user forgote to save the log)
-            SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\saved on program exit " + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", "")
+            SaveTextToFile(LogTextBox.Text, Application.StartupPath + "\saved on program exit " + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log", SaveError)
             LastSavedLOG = Application.StartupPath + "\saved on program exit " + Format(Now, "yyMMdd") + "-" + Format(Hour(Now), "00") + Format(Minute(Now), "00") + Format(Second(Now), "00") + ".log"
         End If
 
+        ' A file that could not be written goes to the handler below with its reason.
+        If SaveError <> "" Then Err.Raise(75, , SaveError)
         ' Runs for every branch, so the stored last-saved path always follows the name chosen
         ' above.
         SaveSetting("Activity Indicator", SettingsSet, "LastSavedLog", LastSavedLOG)
@@ -104,13 +108,13 @@ DefaultError:
 
         Exit Sub
 
-' Resume Next continues with the statement after the one that failed, so the rest of the save
-' steps still run.
+' The previous path comes back, and none of the remaining save steps run.
 CantSaveLogOops:
         MsgBox("Can't save the " + LastSavedLOG + vbCrLf + "Reason: " & Err.Description)
+        LastSavedLOG = LastLog
         SaveSetting("Activity Indicator", SettingsSet, "LastSavedLog", LastLog)
         StatLblSave.Text = "            Save Failed"
-        Resume Next
+        Exit Sub
     End Sub
 
     Private Sub HotSpotForm_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint

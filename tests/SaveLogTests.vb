@@ -25,6 +25,13 @@ Public Class SaveLogTests
                        Assert.Equal(LastSavedLOG, GetSetting("Activity Indicator", "ai-test-save", "LastSavedLog"))
                        IO.File.Delete(Saved)
                    Next
+                   Dim Before = LastSavedLOG
+                   Main.TextSave.Text = "ai-no-such-folder/x"
+                   Dim Said = Ui.Dismissing(Sub() Main.SaveLog("normal"))
+                   Assert.StartsWith("Can't save the " & Application.StartupPath & "\ai-no-such-folder/x.log", Said.Single())
+                   Assert.Equal("Save Failed", Main.StatLblSave.Text.Trim())
+                   Assert.Equal(Before, LastSavedLOG)
+                   Assert.Equal(Before, GetSetting("Activity Indicator", "ai-test-save", "LastSavedLog"))
                    Main.SaveLog("exiting")
                    Assert.Matches("^saved on program exit \d\d" & Month & "\d\d-\d{6}\.log$", LastSavedLOG.Substring(Application.StartupPath.Length + 1))
                    IO.File.Delete(LastSavedLOG)
