@@ -385,9 +385,14 @@ Partial Public Class HotSpotForm
 		LastVerInfo = GetFileContents(UpgradeFilePath, "")
 		Dim LastVerInfoDotted As String = LastVerInfo
 		LastVerInfo = Trim(Replace(LastVerInfo, ".", ""))
-		' Both values are Strings, so this compares text character by character. For example,
-		' "1300" > "1234" is True.
-		If LastVerInfo > CurrVer Then
+		' No file, as after a failed download, or text that is no version leaves nothing to compare.
+		Dim LastVer As Version = Nothing
+		If Not Version.TryParse(LastVerInfoDotted, LastVer) Then
+			MsgBox("Can't read the latest version information! Please check the connection and try again.", MsgBoxStyle.Exclamation, "Activity Indicator Update")
+			Exit Sub
+		End If
+		' Versions compare part by part as numbers, so 1.0.10 is newer than 1.0.9.
+		If LastVer > New Version(CurrVerDotted) Then
 			Dim v = MsgBox("Newer version found! Version " & LastVerInfoDotted & " is released." & vbCrLf & "Would you like to open download site?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Activity Indicator Update")
 			If v = MsgBoxResult.Yes Then
 				Try

@@ -35,9 +35,19 @@ Public Class VersionTests
                    Dim Newer = CheckWithPublished(Main, "99.0.0")
                    Assert.Equal({"Newer version found! Version 99.0.0 is released." & vbCrLf & "Would you like to open download site?"}, Newer)
                    Assert.Equal("99.0.0", Main.GetFileContents(IO.Path.Combine(Application.StartupPath, "Versioncheckfile.txt")))
+                   Assert.StartsWith("Newer version found! Version 10.0 ", CheckWithPublished(Main, "10.0").Single())
                    Dim Older = CheckWithPublished(Main, "0.0.1")
                    Assert.Single(Older)
                    Assert.StartsWith("Program seems to be up to date!", Older(0))
+                   Assert.StartsWith("Program seems to be up to date!", CheckWithPublished(Main, Application.ProductVersion & vbLf).Single())
+                   Dim Proxy = WebRequest.DefaultWebProxy
+                   Dim Closed As New TcpListener(IPAddress.Loopback, 0)
+                   Closed.Start()
+                   WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(Closed.LocalEndpoint, IPEndPoint).Port)
+                   Closed.Stop()
+                   Dim Offline = Ui.Dismissing(Sub() Main.CheckForNewVersionToolStripMenuItem.PerformClick())
+                   WebRequest.DefaultWebProxy = Proxy
+                   Assert.StartsWith("Can't read the latest version information!", Offline.Single())
                    IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Versioncheckfile.txt"))
                End Sub)
     End Sub
