@@ -10,6 +10,7 @@ Partial Public Class HotSpotForm
     ''' indicator window then copy HotSpotPictureBox2, and the drive's volume label is refreshed.
     ''' </summary>
     Public Sub IconActive()
+        Dim Replaced() As IDisposable = {HotSpotPictureBox.Image, HotSpotPictureBox2.Image, HotSpotPictureBox3.Image, ExtraInd.Image, NotifyIcon1.Icon}
         ' IconIndex is expected in 1 to 38. Any other value, including 0, falls to Case Else and
         ' gets the same images as style 1.
         Select Case IconIndex
@@ -327,6 +328,7 @@ Partial Public Class HotSpotForm
         Else
 
         End If
+        DisposeReplaced(Replaced)
     End Sub
 
     ''' <summary>
@@ -335,6 +337,7 @@ Partial Public Class HotSpotForm
     ''' hdoff). ExtraInd and the floating indicator window then copy HotSpotPictureBox2.
     ''' </summary>
     Public Sub IconInactive()
+        Dim Replaced() As IDisposable = {HotSpotPictureBox2.Image, NotifyIcon1.Icon}
         Dim Inactive As Icon
         Select Case IconIndex
             Case 7, 9 To 38
@@ -351,5 +354,17 @@ Partial Public Class HotSpotForm
         If BlinkMyIcon = True Then
             Me.Icon = NotifyIcon1.Icon
         End If
+        DisposeReplaced(Replaced)
+    End Sub
+
+    ''' <summary>
+    ''' Disposes each of the given images and icons that no indicator shows any more, so that a
+    ''' blink does not leave them to the finalizer.
+    ''' </summary>
+    Private Sub DisposeReplaced(ByVal Replaced() As IDisposable)
+        Dim Shown() As Object = {HotSpotPictureBox.Image, HotSpotPictureBox2.Image, HotSpotPictureBox3.Image, ExtraInd.Image, FrmInd.PictureBox1.Image, NotifyIcon1.Icon, Me.Icon}
+        For Each Old In Replaced
+            If Old IsNot Nothing AndAlso Array.IndexOf(Shown, Old) < 0 Then Old.Dispose()
+        Next
     End Sub
 End Class

@@ -17,9 +17,12 @@ Public Class WatchTests
                    Assert.Contains("Change: " & First, Main.LogTextBox.Lines)
                    Assert.True(Dirty(Main))
                    Assert.Equal(Ui.Colour(ActivityIndicator.My.Resources.hd2), Ui.Colour(Main.HotSpotPictureBox2.Image))
+                   Dim Lit = Main.HotSpotPictureBox2.Image
 
                    Ui.Pump(Main.Timer1.Interval + 500, Function() Not Main.Timer1.Enabled)
                    Assert.Equal(Ui.Colour(ActivityIndicator.My.Resources.hd1), Ui.Colour(Main.HotSpotPictureBox2.Image))
+                   ' The blink's images are let go once the indicator no longer shows them.
+                   Assert.Throws(Of ArgumentException)(Function() Lit.Width)
                    Assert.Contains("Activities: ", Main.StatLbl3.Text)
 
                    ' Mono's watcher reports a rename as a delete and a create; the rename event that
