@@ -14,13 +14,13 @@ Public Class FrmGuide1
         ' Centers this form over the main form, e.g. widths 400 and 344 give an offset of 28.
         Me.Left = HotSpotForm.Left + (HotSpotForm.Width - Me.Width) / 2
         FormatText()
-        ' Relative paths resolve against the current directory. The shortcut button shows only if
-        ' both interop files are found.
-        If IO.File.Exists("Interop.IWshRuntimeLibrary.dll") Then
+        ' The interop files are looked for in the program folder. The shortcut button shows only if
+        ' both are found.
+        If IO.File.Exists(IO.Path.Combine(Application.StartupPath, "Interop.IWshRuntimeLibrary.dll")) Then
         Else
             Button2.Visible = False
         End If
-        If IO.File.Exists("Interop.Scripting.dll") Then
+        If IO.File.Exists(IO.Path.Combine(Application.StartupPath, "Interop.Scripting.dll")) Then
         Else
             Button2.Visible = False
         End If
@@ -36,7 +36,7 @@ Public Class FrmGuide1
         RichTextBox1.SelectionFont = FontFormat
 
         RichTextBox1.SelectionStart = RichTextBox1.Find("C:\Activity Indicator\Activity Indicator")
-        Dim FontFormat1 As New Font(RichTextBox1.Font, FontStyle.Bold)
+        Dim FontFormat1 As New Font(RichTextBox1.Font, FontStyle.Bold Or FontStyle.Italic)
         RichTextBox1.SelectionFont = FontFormat1
         RichTextBox1.SelectionStart = RichTextBox1.Find("settings2 ")
         Dim FontFormat2 As New Font(RichTextBox1.Font, FontStyle.Italic)
@@ -61,7 +61,7 @@ Public Class FrmGuide1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
-            ' Any failure is swallowed, so the user gets no message.
+            ' Create_ShortCut tells the user of a failure itself.
             Create_ShortCut(Application.ExecutablePath, "Desktop", "Activity Indicator (Settings2)", "settings2", Application.StartupPath, IWshRuntimeLibrary.WshWindowStyle.WshNormalFocus, 0)
         Catch ex As Exception
         End Try

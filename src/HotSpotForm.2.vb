@@ -25,6 +25,8 @@ Partial Public Class HotSpotForm
             ' Set before Close so the shutdown close is marked as an exit.
             inExit = True
             Me.Close()
+            ' A nonzero result lets the session end.
+            m.Result = New IntPtr(1)
         Else
             MyBase.WndProc(m)
         End If

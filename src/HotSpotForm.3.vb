@@ -240,7 +240,7 @@ Partial Public Class HotSpotForm
             SaveSetting("Activity Indicator", SettingsSet, "IconIndex", CStr(IconIndex))
             SaveSetting("Activity Indicator", SettingsSet, "InteractKeyboard", CStr(InteractKeyboard))
             SaveSetting("Activity Indicator", SettingsSet, "WhichKey", WhichKey)
-            SaveSetting("Activity Indicator", SettingsSet, "Maxholdtime", CStr(60))
+            SaveSetting("Activity Indicator", SettingsSet, "Maxholdtime", GetSetting("Activity Indicator", SettingsSet, "Maxholdtime", CStr(60)))
             SaveSetting("Activity Indicator", SettingsSet, "StayOnTop", CStr(CheckOntop.Checked))
             SaveSetting("Activity Indicator", SettingsSet, "CheckSaveOnExit", CStr(CheckSaveOnExit.Checked))
             SaveSetting("Activity Indicator", SettingsSet, "TextInc", TextInc.Text)

@@ -182,27 +182,27 @@ Partial Public Class HotSpotForm
                 FrmLatestLines.Label2.Text = B
             End If
             FrmLatestLines.Label2.Left = FrmLatestLines.Label1.Left + FrmLatestLines.Label1.Width + 1
-            If FrmLatestLines.Label1.Text.IndexOf("Delete") > 0 Then
+            If FrmLatestLines.Label1.Text.IndexOf("Delete") >= 0 Then
                 FrmLatestLines.Label1.ForeColor = Color.Red
             Else
                 FrmLatestLines.Label1.ForeColor = Color.Black
             End If
-            If FrmLatestLines.Label3.Text.IndexOf("Delete") > 0 Then
+            If FrmLatestLines.Label3.Text.IndexOf("Delete") >= 0 Then
                 FrmLatestLines.Label3.ForeColor = Color.Red
             Else
                 FrmLatestLines.Label3.ForeColor = Color.Black
             End If
-            If FrmLatestLines.Label5.Text.IndexOf("Delete") > 0 Then
+            If FrmLatestLines.Label5.Text.IndexOf("Delete") >= 0 Then
                 FrmLatestLines.Label5.ForeColor = Color.Red
             Else
                 FrmLatestLines.Label5.ForeColor = Color.Black
             End If
-            If FrmLatestLines.Label7.Text.IndexOf("Delete") > 0 Then
+            If FrmLatestLines.Label7.Text.IndexOf("Delete") >= 0 Then
                 FrmLatestLines.Label7.ForeColor = Color.Red
             Else
                 FrmLatestLines.Label7.ForeColor = Color.Black
             End If
-            If FrmLatestLines.Label9.Text.IndexOf("Delete") > 0 Then
+            If FrmLatestLines.Label9.Text.IndexOf("Delete") >= 0 Then
                 FrmLatestLines.Label9.ForeColor = Color.Red
             Else
                 FrmLatestLines.Label9.ForeColor = Color.Black
@@ -372,9 +372,11 @@ Partial Public Class HotSpotForm
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' TopMost is turned off so the dialog is not covered by this window.
+        ' TopMost is turned off so the dialog is not covered by this window, and set again from
+        ' "Stay on top" when it closes.
         Me.TopMost = False
         Form1.ShowDialog()
+        CheckOntop_CheckedChanged(sender, e)
     End Sub
 
 

@@ -141,10 +141,11 @@ Partial Public Class HotSpotForm
 		LogClearButton_Click(sender, e)
 	End Sub
 	Private Sub AboutToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutToolStripMenuItem2.Click
-		' Top-most is switched off first so the dialog can come in front. It is not turned back on
-		' here.
+		' Top-most is switched off first so the dialog can come in front, and set again from
+		' "Stay on top" when it closes.
 		TopMost = False
 		Form1.ShowDialog()
+		CheckOntop_CheckedChanged(sender, e)
 	End Sub
 	Private Sub CheckHold_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckHold.CheckedChanged
 
@@ -474,14 +475,14 @@ Partial Public Class HotSpotForm
 		If ShowExtraForm = True Then FrmInd.Show() 'Show extra FrmInd form
 
 		'Show/hide shortcut to desktop menu option if the interop libraries do not exist
-		If System.IO.File.Exists("Interop.IWshRuntimeLibrary.dll") Then
+		If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, "Interop.IWshRuntimeLibrary.dll")) Then
 			CreateShortcutToDesktopToolStripMenuItem.Visible = True
 		Else
 			CreateShortcutToDesktopToolStripMenuItem.Visible = False
 		End If
 		' Runs after the IWshRuntimeLibrary check, so the menu's final visibility follows this
-		' file alone. Both names are relative and resolve against the current working directory.
-		If System.IO.File.Exists("Interop.Scripting.dll") Then
+		' file alone. Both files are looked for in the program folder.
+		If System.IO.File.Exists(System.IO.Path.Combine(Application.StartupPath, "Interop.Scripting.dll")) Then
 			CreateShortcutToDesktopToolStripMenuItem.Visible = True
 		Else
 			CreateShortcutToDesktopToolStripMenuItem.Visible = False
@@ -523,6 +524,7 @@ Partial Public Class HotSpotForm
 			.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
 			.SetValue(ApplicationName, ApplicationPath)
 		End With
+		Rk.Close()
 	End Sub
 	Public Sub RemoveValue(ByVal ApplicationName As String)
 		Dim Rk As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
@@ -531,6 +533,7 @@ Partial Public Class HotSpotForm
 			' False means no error when the value is already absent.
 			.DeleteValue(ApplicationName, False)
 		End With
+		Rk.Close()
 	End Sub
 	Private Sub CreateShortcutToDesktopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateShortcutToDesktopToolStripMenuItem.Click
 		Try

@@ -71,7 +71,7 @@ Module Module1
 
 			' Trap errors
 		Catch ex As Exception
-
+			MsgBox("Can't create the shortcut - " & ex.Message, MsgBoxStyle.Exclamation)
 		End Try
 	End Sub
 
