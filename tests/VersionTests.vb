@@ -4,20 +4,25 @@ Imports System.Net.Sockets
 Public Class VersionTests
     ''' <summary>
     ''' Runs the version check with the web proxy pointed at this machine, where a small server
-    ''' hands out the given Versioncheckfile.txt; gives back what the check said.
+    ''' hands out the given Versioncheckfile.txt, or refuses the connection when there is none;
+    ''' gives back what the check said.
     ''' </summary>
     Private Shared Function CheckWithPublished(ByVal Main As HotSpotForm, ByVal Published As String) As List(Of String)
         Dim Server As New TcpListener(IPAddress.Loopback, 0)
         Server.Start()
-        Dim Serving = Threading.Tasks.Task.Run(Sub()
-                                                    Using Client = Server.AcceptTcpClient(), Stream = Client.GetStream()
-                                                        Dim Reader As New IO.StreamReader(Stream)
-                                                        While Reader.ReadLine() <> ""
-                                                        End While
-                                                        Dim Reply = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & Published.Length & vbCrLf & vbCrLf & Published)
-                                                        Stream.Write(Reply, 0, Reply.Length)
-                                                    End Using
-                                                End Sub)
+        If Published Is Nothing Then
+            Server.Stop()
+        Else
+            Threading.Tasks.Task.Run(Sub()
+                                         Using Client = Server.AcceptTcpClient(), Stream = Client.GetStream()
+                                             Dim Reader As New IO.StreamReader(Stream)
+                                             While Reader.ReadLine() <> ""
+                                             End While
+                                             Dim Reply = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & Published.Length & vbCrLf & vbCrLf & Published)
+                                             Stream.Write(Reply, 0, Reply.Length)
+                                         End Using
+                                     End Sub)
+        End If
         Dim Proxy = WebRequest.DefaultWebProxy
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(Server.LocalEndpoint, IPEndPoint).Port)
         Try
@@ -40,14 +45,7 @@ Public Class VersionTests
                    Assert.Single(Older)
                    Assert.StartsWith("Program seems to be up to date!", Older(0))
                    Assert.StartsWith("Program seems to be up to date!", CheckWithPublished(Main, Application.ProductVersion & vbLf).Single())
-                   Dim Proxy = WebRequest.DefaultWebProxy
-                   Dim Closed As New TcpListener(IPAddress.Loopback, 0)
-                   Closed.Start()
-                   WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(Closed.LocalEndpoint, IPEndPoint).Port)
-                   Closed.Stop()
-                   Dim Offline = Ui.Dismissing(Sub() Main.CheckForNewVersionToolStripMenuItem.PerformClick())
-                   WebRequest.DefaultWebProxy = Proxy
-                   Assert.StartsWith("Can't read the latest version information!", Offline.Single())
+                   Assert.StartsWith("Can't read the latest version information!", CheckWithPublished(Main, Nothing).Single())
                    IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Versioncheckfile.txt"))
                End Sub)
     End Sub
