@@ -112,7 +112,7 @@ Partial Class HotSpotForm
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CreateShortcutToDesktopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SendToSystemTrayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -1266,7 +1266,7 @@ Partial Class HotSpotForm
         '
         'FileToolStripMenuItem1
         '
-        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CreateShortcutToDesktopToolStripMenuItem, Me.ExitToolStripMenuItem2, Me.ToolStripMenuItem2, Me.ExitToolStripMenuItem3})
+        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CreateShortcutToDesktopToolStripMenuItem, Me.SendToSystemTrayToolStripMenuItem, Me.ToolStripMenuItem2, Me.ExitToolStripMenuItem3})
         Me.FileToolStripMenuItem1.Name = "FileToolStripMenuItem1"
         Me.FileToolStripMenuItem1.Size = New System.Drawing.Size(35, 20)
         Me.FileToolStripMenuItem1.Text = "File"
@@ -1278,11 +1278,11 @@ Partial Class HotSpotForm
         Me.CreateShortcutToDesktopToolStripMenuItem.Text = "Create shortcut to desktop"
         Me.CreateShortcutToDesktopToolStripMenuItem.Visible = False
         '
-        'ExitToolStripMenuItem2
+        'SendToSystemTrayToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem2.Name = "ExitToolStripMenuItem2"
-        Me.ExitToolStripMenuItem2.Size = New System.Drawing.Size(204, 22)
-        Me.ExitToolStripMenuItem2.Text = "Send to system tray"
+        Me.SendToSystemTrayToolStripMenuItem.Name = "SendToSystemTrayToolStripMenuItem"
+        Me.SendToSystemTrayToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
+        Me.SendToSystemTrayToolStripMenuItem.Text = "Send to system tray"
         '
         'ToolStripMenuItem2
         '

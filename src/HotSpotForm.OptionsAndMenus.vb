@@ -126,7 +126,7 @@ Partial Public Class HotSpotForm
 
 
 	'Code with contextmenu strips (replacement of previous code)===============================
-	Private Sub ExitToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem2.Click
+	Private Sub SendToSystemTrayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendToSystemTrayToolStripMenuItem.Click
 		Me.Close()                                                                                     ' Exit to tray
 		NotifyIcon1.Visible = True
 
@@ -347,7 +347,7 @@ Partial Public Class HotSpotForm
 		End Try
 
 	End Sub
-	Private Sub st_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtraInd.Click
+	Private Sub ExtraInd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtraInd.Click
 
 		TabControl1.SelectedTab = TabPage1
 		FrmInd.Show()
@@ -375,7 +375,7 @@ Partial Public Class HotSpotForm
 
 	End Sub
 
-	Private Sub CheckForNewVersionToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles CheckForNewVersionToolStripMenuItem.Click
+	Private Sub CheckForNewVersionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CheckForNewVersionToolStripMenuItem.Click
 		Dim LastVerInfo As String 'Last version from file
 		Dim CurrVer As String = Application.ProductVersion 'Current version
 		Dim CurrVerDotted As String = CurrVer

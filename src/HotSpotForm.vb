@@ -84,7 +84,7 @@ Partial Public Class HotSpotForm
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SendToSystemTrayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -165,7 +165,7 @@ Partial Public Class HotSpotForm
     ''' In the returned value, the low-order bit is set while a toggle key such as Caps Lock, Num
     ''' Lock or Scroll Lock is on, and the high-order bit is set while the key is held down.
     ''' </summary>
-    Declare Function GetKeyState Lib "user32" (ByVal ByValnVirtKey As Integer) As Integer
+    Declare Function GetKeyState Lib "user32" (ByVal nVirtKey As Integer) As Integer
     ''' <summary>
     ''' The ANSI entry point takes a root path such as "C:\" and returns a drive type code, for
     ''' example 2 for removable, 3 for fixed, 4 for remote and 5 for CD-ROM.
