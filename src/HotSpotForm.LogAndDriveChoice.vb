@@ -87,7 +87,6 @@ Partial Public Class HotSpotForm
                     End If
                     LogTextBox.AppendText(s)
                     LinesLogged += 1
-                    Const SB_BOTTOM = 7
                     ' Scrolls the log to its last line. The hold box is not scrolled.
                     SendMessage(LogTextBox.Handle, WM_VSCROLL, SB_BOTTOM, 0)
                 End If

@@ -35,22 +35,22 @@ Partial Public Class HotSpotForm
 	''' key, and 3 sends the release. The program relies on this pair to switch a light on or off.
 	''' </summary>
 	Public Sub GetKeysStart()										'Gets the first state of lock keys and sets them to "locked-off" state
-		CapsLockI = GetKeyState(&H14)
-		NumLockI = GetKeyState(&H90)
-		ScrollI = GetKeyState(&H91)
+		CapsLockI = GetKeyState(VK_CAPSLOCK)
+		NumLockI = GetKeyState(VK_NUMLOCK)
+		ScrollI = GetKeyState(VK_SCROLL)
 		' A state of 1 is taken as light on. Only the selected key is switched off, so its light
 		' starts dark and can blink. The other lights keep their state.
 		If CapsLockI = 1 And WhichKey = "caps" Then
-			keybd_event(&H14, &H14, 1, 0)
-			keybd_event(&H14, &H14, 3, 0)
+			keybd_event(VK_CAPSLOCK, &H14, 1, 0)
+			keybd_event(VK_CAPSLOCK, &H14, 3, 0)
 		End If
 		If NumLockI = 1 And WhichKey = "num" Then
-			keybd_event(&H90, &H14, 1, 0)
-			keybd_event(&H90, &H14, 3, 0)
+			keybd_event(VK_NUMLOCK, &H14, 1, 0)
+			keybd_event(VK_NUMLOCK, &H14, 3, 0)
 		End If
 		If ScrollI = 1 And WhichKey = "scroll" Then
-			keybd_event(&H91, &H14, 1, 0)
-			keybd_event(&H91, &H14, 3, 0)
+			keybd_event(VK_SCROLL, &H14, 1, 0)
+			keybd_event(VK_SCROLL, &H14, 3, 0)
 		End If
 	End Sub
 	''' <summary>
@@ -59,27 +59,27 @@ Partial Public Class HotSpotForm
 	''' again.
 	''' </summary>
 	Public Sub GetKeysExit()										'Reset key states to their original value
-		CapsLockII = GetKeyState(&H14)
-		NumLockII = GetKeyState(&H90)
-		ScrollII = GetKeyState(&H91)
+		CapsLockII = GetKeyState(VK_CAPSLOCK)
+		NumLockII = GetKeyState(VK_NUMLOCK)
+		ScrollII = GetKeyState(VK_SCROLL)
 		If CapsLockI <> CapsLockII Then
-			keybd_event(&H14, &H14, 1, 0)
-			keybd_event(&H14, &H14, 3, 0)
+			keybd_event(VK_CAPSLOCK, &H14, 1, 0)
+			keybd_event(VK_CAPSLOCK, &H14, 3, 0)
 		End If
 		If NumLockI <> NumLockII Then
-			keybd_event(&H90, &H14, 1, 0)
-			keybd_event(&H90, &H14, 3, 0)
+			keybd_event(VK_NUMLOCK, &H14, 1, 0)
+			keybd_event(VK_NUMLOCK, &H14, 3, 0)
 		End If
 		If ScrollI <> ScrollII Then
-			keybd_event(&H91, &H14, 1, 0)
-			keybd_event(&H91, &H14, 3, 0)
+			keybd_event(VK_SCROLL, &H14, 1, 0)
+			keybd_event(VK_SCROLL, &H14, 3, 0)
 		End If
 	End Sub
 	Public Sub JustGetKeys()										'Ask for key state and assign it to the variable
 		Try
-			CapsLockI = GetKeyState(&H14)
-			NumLockI = GetKeyState(&H90)
-			ScrollI = GetKeyState(&H91)
+			CapsLockI = GetKeyState(VK_CAPSLOCK)
+			NumLockI = GetKeyState(VK_NUMLOCK)
+			ScrollI = GetKeyState(VK_SCROLL)
 		Catch Ex As Exception
 			Exit Sub
 		End Try
@@ -159,8 +159,8 @@ Partial Public Class HotSpotForm
 				LogTextBox.AppendText(Environment.NewLine)
 			End If
 			LogTextBox.Text = LogTextBox.Text + HoldTextBox.Text
-			' 7 scrolls the text box to the bottom (SB_BOTTOM), so the appended lines are in view.
-			SendMessage(LogTextBox.Handle, WM_VSCROLL, 7, 0)
+			' Scrolls the text box to the bottom, so the appended lines are in view.
+			SendMessage(LogTextBox.Handle, WM_VSCROLL, SB_BOTTOM, 0)
 			HoldTextBox.Text = ""
 			Timer3.Enabled = False
 			StatLblSave.Text = ""
