@@ -39,10 +39,8 @@ Public Class FrmGuide1
         Dim FontFormat1 As New Font(RichTextBox1.Font, FontStyle.Bold Or FontStyle.Italic)
         RichTextBox1.SelectionFont = FontFormat1
         RichTextBox1.SelectionStart = RichTextBox1.Find("settings2 ")
-        Dim FontFormat2 As New Font(RichTextBox1.Font, FontStyle.Italic)
         RichTextBox1.SelectionFont = FontFormat
         RichTextBox1.SelectionStart = RichTextBox1.Find("settings2 ")
-        Dim FontFormat3 As New Font(RichTextBox1.Font, FontStyle.Bold)
         RichTextBox1.SelectionFont = FontFormat1
 
         RichTextBox1.SelectionStart = RichTextBox1.Find("settings1")

@@ -63,15 +63,14 @@ Partial Public Class HotSpotForm
         ' Any COM failure falls through, so a missing drive yields -1 or an empty result instead
         ' of an exception.
         On Error Resume Next
-        Dim fso, d, result
+        Dim fso, d
         fso = CreateObject("Scripting.FileSystemObject")
         If DriveLetter <> "" Then
-            result = fso.GetDrive(DriveLetter)
+            d = fso.GetDrive(DriveLetter)
         Else
             ' An empty letter means the drive the program started from.
-            result = fso.GetDrive(fso.GetDriveName(Application.StartupPath))
+            d = fso.GetDrive(fso.GetDriveName(Application.StartupPath))
         End If
-        d = result
         If d.IsReady Then
             ' Abs keeps the serial non-negative, so -1 stays distinct as the not-ready result.
             GetDriveSerialNumber = Math.Abs(d.SerialNumber)
@@ -79,13 +78,12 @@ Partial Public Class HotSpotForm
             GetDriveSerialNumber = -1
         End If
         d = Nothing
-        result = Nothing
         fso = Nothing
     End Function
 
     Private Function BytesToMegabytes(ByVal Bytes As Long) As Long
         Dim Disk As Double
-        Disk = CDbl(Bytes / 1024 / 1024)
+        Disk = Bytes / 1024 / 1024
         ' This rounds to whole megabytes. For example, 3,670,016 bytes is 3.5 MB, formatted as
         ' "3.50", and CLng rounds it to 4.
         BytesToMegabytes = CLng(Format(Disk, "###,###,##0.00"))
@@ -102,8 +100,7 @@ Partial Public Class HotSpotForm
     End Function
 
     Public Function ListAllDrives() As String()
-        Dim allDrives() As String = Directory.GetLogicalDrives()
-        Return (allDrives)
+        Return Directory.GetLogicalDrives()
     End Function
     Public Property Path() As String
         Get

@@ -308,22 +308,21 @@ Partial Public Class HotSpotForm
         Try
             ComboBox1.Items.Clear()
             Dim drives() As String
-            Dim drive As String, strDriveInfo As String
+            Dim drive As String
 
             drives = ListAllDrives()
 
             For Each drive In drives
-                strDriveInfo = drive.ToString
-                Select Case GetDriveType(strDriveInfo)
+                Select Case GetDriveType(drive)
 
                     Case eDeviceType.Removable
                         If CheckRemovable.Checked Then
-                            ComboBox1.Items.Add(drive.ToString)
+                            ComboBox1.Items.Add(drive)
                         End If
 
                     Case eDeviceType.Fixed
 
-                        ComboBox1.Items.Add(drive.ToString)
+                        ComboBox1.Items.Add(drive)
 
                     Case eDeviceType.Network
                     Case eDeviceType.CDROM

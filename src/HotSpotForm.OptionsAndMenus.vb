@@ -378,23 +378,19 @@ Partial Public Class HotSpotForm
 	Private Sub CheckForNewVersionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CheckForNewVersionToolStripMenuItem.Click
 		Dim LastVerInfo As String 'Last version from file
 		Dim CurrVer As String = Application.ProductVersion 'Current version
-		Dim CurrVerDotted As String = CurrVer
-		CurrVer = Trim(Replace(CurrVer, ".", "")) 'trimmed current version
 		DownloadFile()
 		' UpgradeFilePath is set by DownloadFile even when the download fails. In that case
 		' GetFileContents returns Nothing.
 		LastVerInfo = GetFileContents(UpgradeFilePath, "")
-		Dim LastVerInfoDotted As String = LastVerInfo
-		LastVerInfo = Trim(Replace(LastVerInfo, ".", ""))
 		' No file, as after a failed download, or text that is no version leaves nothing to compare.
 		Dim LastVer As Version = Nothing
-		If Not Version.TryParse(LastVerInfoDotted, LastVer) Then
+		If Not Version.TryParse(LastVerInfo, LastVer) Then
 			MsgBox("Can't read the latest version information! Please check the connection and try again.", MsgBoxStyle.Exclamation, "Activity Indicator Update")
 			Exit Sub
 		End If
 		' Versions compare part by part as numbers, so 1.0.10 is newer than 1.0.9.
-		If LastVer > New Version(CurrVerDotted) Then
-			Dim v = MsgBox("Newer version found! Version " & LastVerInfoDotted & " is released." & vbCrLf & "Would you like to open download site?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Activity Indicator Update")
+		If LastVer > New Version(CurrVer) Then
+			Dim v = MsgBox("Newer version found! Version " & LastVerInfo & " is released." & vbCrLf & "Would you like to open download site?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Activity Indicator Update")
 			If v = MsgBoxResult.Yes Then
 				Try
 					System.Diagnostics.Process.Start("https://downloads.example/activity-indicator")
@@ -403,7 +399,7 @@ Partial Public Class HotSpotForm
 			ElseIf v = MsgBoxResult.No Then
 			End If
 		Else
-			MsgBox("Program seems to be up to date! Version " & CurrVerDotted & " is latest known", MsgBoxStyle.Information, "Activity Indicator Update")
+			MsgBox("Program seems to be up to date! Version " & CurrVer & " is latest known", MsgBoxStyle.Information, "Activity Indicator Update")
 		End If
 	End Sub
 	Public Sub DownloadFile()

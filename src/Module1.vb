@@ -57,7 +57,7 @@ Module Module1
 				.TargetPath = sTargetPath
 				.Arguments = sArguments
 				.WorkingDirectory = sWorkPath
-				.WindowStyle = CInt(eWinStyle)
+				.WindowStyle = eWinStyle
 				' The format is path,index, and index 0 uses the first icon in the target file.
 				.IconLocation = sTargetPath & "," & iIconNum
 
