@@ -276,7 +276,7 @@ Partial Public Class HotSpotForm
     End Sub
 
     ''' <summary>
-    ''' This is the only path that sets inExit, so it is the only way to make the form save and
+    ''' Only MyExit and a session end (WndProc) set inExit, so only they make the form save and
     ''' really close.
     ''' </summary>
     Friend Sub MyExit()

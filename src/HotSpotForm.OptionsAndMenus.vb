@@ -534,7 +534,7 @@ Partial Public Class HotSpotForm
 	Private Sub CreateShortcutToDesktopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateShortcutToDesktopToolStripMenuItem.Click
 		Try
 			' The shortcut starts this exe with the argument settings1 and the program folder as
-			' its working directory. Any failure is ignored.
+			' its working directory. Create_ShortCut tells the user of a failure itself.
 			Create_ShortCut(Application.ExecutablePath, "Desktop", "Activity Indicator (Settings1)", "settings1", Application.StartupPath, IWshRuntimeLibrary.WshWindowStyle.WshNormalFocus, 0)
 		Catch ex As Exception
 		End Try

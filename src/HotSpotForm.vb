@@ -202,9 +202,6 @@ Partial Public Class HotSpotForm
     ''' </summary>
     Private Declare Function GetDiskFreeSpaceEx Lib "kernel32" Alias "GetDiskFreeSpaceExA" (ByVal lpDirectoryName As String, ByRef lpFreeBytesAvailableToCaller As Long, ByRef lpTotalNumberOfBytes As Long, ByRef lpTotalNumberOfFreeBytes As Long) As Long
     Public Starting As Boolean
-    ''' <summary>
-    ''' Starts False and is only initialized here.
-    ''' </summary>
     Private inExit As Boolean = False
     ''' <summary>
     ''' Starts True, so anything that checks it treats the form as still loading until it is
@@ -212,7 +209,7 @@ Partial Public Class HotSpotForm
     ''' </summary>
     Private inLoad As Boolean = True
     ''' <summary>
-    ''' Starts False, so the form begins with no unsaved changes.
+    ''' True while activity is shown: DataNew sets it and DataVisited clears it.
     ''' </summary>
     Private dirty As Boolean = False
     Public Seldrive As String
@@ -224,9 +221,6 @@ Partial Public Class HotSpotForm
     Private UpgradeFilePath As String
     Private ShowExtraForm As Boolean
     Private BlinkMyIcon As Boolean
-    ''' <summary>
-    ''' ThreeLines starts as True.
-    ''' </summary>
     Private ThreeLines As Boolean = True
 
     Public Sub New()

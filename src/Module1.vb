@@ -26,8 +26,8 @@ Module Module1
 	Public DoNotSaveThis As Boolean
 
 	''' <summary>
-	''' The .lnk is written to the current user's desktop folder as sShortCutName plus .lnk. Errors
-	''' are swallowed, so callers get no sign of failure.
+	''' The .lnk is written to the current user's desktop folder as sShortCutName plus .lnk. A
+	''' failure is shown to the user in a message.
 	''' </summary>
 	Public Sub Create_ShortCut(ByVal sTargetPath As String, _
 							 ByVal sShortCutPath As String, _
